@@ -1,5 +1,6 @@
 ' Stand-in for the MicroFour.StrataFrame business object base, which no package registry serves:
-' only the members that ComboTesting's files call.
+' only the members that ComboTesting's files call. Its fill methods load rows from PostgreSQL through
+' Npgsql, on the "Default" connection string of the program's App.config.
 
 Namespace Business
 
@@ -15,6 +16,18 @@ Namespace Business
 
         Public Property ParentContainer As ContainerControl
         Public Property SynchronizingObject As ISynchronizeInvoke
+
+        ''' <summary>The rows that the last fill loaded.</summary>
+        Public Property CurrentDataTable As New DataTable
+
+        ''' <summary>Replaces CurrentDataTable with the rows that the query returns.</summary>
+        Protected Sub FillDataTable(ByVal sql As String)
+            Dim table As New DataTable
+            Using adapter As New NpgsqlDataAdapter(sql, ConfigurationManager.ConnectionStrings("Default").ConnectionString)
+                adapter.Fill(table)
+            End Using
+            Me.CurrentDataTable = table
+        End Sub
     End Class
 
 End Namespace
